@@ -34,8 +34,8 @@ Public Class fAddText
             Me.Cursor = System.Windows.Forms.Cursors.Arrow
             ' Moves the window by the drag distance: pressed at X=10 and released at X=50 moves it
             ' 40 pixels right.
-            Me.Left = CInt(Me.Left + (e.Location.X - CDouble(X.Text)))
-            Me.Top = CInt(Me.Top + (e.Location.Y - CDouble(Y.Text)))
+            Me.Left = CInt(Me.Left + (e.Location.X - CDbl(X.Text)))
+            Me.Top = CInt(Me.Top + (e.Location.Y - CDbl(Y.Text)))
             sys.Enabled = True
         End If
     End Sub
