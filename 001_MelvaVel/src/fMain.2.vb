@@ -77,7 +77,7 @@ Partial Public Class fMain
             ltitle.Text = CType(sender, WebBrowser).DocumentTitle
             cmbAdd.Items.Insert(0, CType(sender, WebBrowser).Url.ToString())
         End If
-        Dim cur As String = CType(sender, WebBrowser).Document.Url.AbsoluteUri
+        Dim cur As String = CType(sender, WebBrowser).Url.AbsoluteUri
         If cur.StartsWith("res://ieframe", StringComparison.Ordinal) Then
             TabC.SelectedTab.Text = "Alrotro WebPlaza"
             ltitle.Text = "Alrotro WebPlaza"
