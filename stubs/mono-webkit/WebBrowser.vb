@@ -99,6 +99,9 @@ Namespace Mono.WebKit
 
         Public Function Load(ByVal handle As IntPtr, ByVal width As Integer, ByVal height As Integer) As Boolean
             control = Control.FromHandle(handle)
+            ' Mono's proxies can't be called from the finalizer thread, which has no remoting
+            ' context; the control is disposed with its form instead.
+            GC.SuppressFinalize(control)
             Return True
         End Function
 

@@ -1,0 +1,2 @@
+' The programs share one X display: one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>

@@ -1,0 +1,103 @@
+''' <summary>
+''' Drives the programs as a user does, from the test's thread: the programs run on a UI thread of
+''' their own, started through their own entry points. Act runs a user's action on the UI thread
+''' without waiting for it (it may open a modal dialog); Read waits for a value from the UI thread.
+''' </summary>
+Friend Module Ui
+
+    Friend Const Patience As Integer = 30000
+
+    Friend Sub Start(ByVal program As Type, ByVal ParamArray args As String())
+        Dim ui As New Thread(Sub() program.Assembly.EntryPoint.Invoke(Nothing, New Object() {args}))
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Starts the browser as MelvaVel.exe does, passes the trial gate with "Start DEMO" and closes
+    ''' What's New with OK; returns the main window.
+    ''' </summary>
+    Friend Function OpenBrowser(ByVal ParamArray args As String()) As MelvaVel.fMain
+        Start(GetType(MelvaVel.fMain), args)
+        Dim gate = WaitForm(Of MelvaVel.fReg)()
+        Act(gate, Sub() gate.bsave.PerformClick())
+        Dim news = WaitForm(Of MelvaVel.fWhatsNew)()
+        Act(news, Sub() news.bOk.PerformClick())
+        Dim main = WaitForm(Of MelvaVel.fMain)()
+        WaitUntil(main, Function() Not news.Visible AndAlso main.TabC.TabCount > 0, "the main window with a tab")
+        Return main
+    End Function
+
+    Friend Function WaitForm(Of T As Form)() As T
+        Return WaitFor(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible), GetType(T).Name)
+    End Function
+
+    Friend Function WaitForm(ByVal caption As String) As Form
+        Return WaitFor(Function() Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text = caption), caption)
+    End Function
+
+    ''' <summary>
+    ''' Polls until find gives something; the open forms may change while they are read.
+    ''' </summary>
+    Friend Function WaitFor(Of R As Class)(ByVal find As Func(Of R), ByVal what As String) As R
+        Dim until As Date = Date.Now.AddMilliseconds(Patience)
+        Do
+            Try
+                Dim found As R = find()
+                If found IsNot Nothing Then Return found
+            Catch ex As InvalidOperationException
+            End Try
+            Thread.Sleep(100)
+        Loop While Date.Now < until
+        Throw New TimeoutException("Waited in vain for " & what)
+    End Function
+
+    Friend Sub WaitUntil(ByVal ui As Control, ByVal condition As Func(Of Boolean), ByVal what As String)
+        Dim until As Date = Date.Now.AddMilliseconds(Patience)
+        Do Until Read(ui, condition)
+            If Date.Now > until Then Throw New TimeoutException("Waited in vain for " & what)
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
+    Friend Sub Act(ByVal ui As Control, ByVal action As Action)
+        ui.BeginInvoke(action)
+    End Sub
+
+    Friend Function Read(Of R)(ByVal ui As Control, ByVal value As Func(Of R)) As R
+        Return CType(ui.Invoke(value), R)
+    End Function
+
+    ''' <summary>
+    ''' Types an address into the address box and presses Enter, as a user does.
+    ''' </summary>
+    Friend Sub Browse(ByVal main As MelvaVel.fMain, ByVal address As String)
+        Act(main, Sub()
+                      main.Activate()
+                      main.cmbAdd.Focus()
+                      main.cmbAdd.Text = address
+                      SendKeys.Send("{ENTER}")
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Waits until the selected tab has finished loading the page with this title.
+    ''' </summary>
+    Friend Sub WaitTitle(ByVal main As MelvaVel.fMain, ByVal title As String)
+        WaitUntil(main, Function() main.TabC.SelectedTab.Text = title AndAlso CurrentPage(main).ReadyState = WebBrowserReadyState.Complete, "the page " & title)
+    End Sub
+
+    Friend Function CurrentPage(ByVal main As MelvaVel.fMain) As WebBrowser
+        Return CType(main.TabC.SelectedTab.Controls(0), WebBrowser)
+    End Function
+
+    ''' <summary>
+    ''' Writes a page into a folder of the test's own and returns its path.
+    ''' </summary>
+    Friend Function WritePage(ByVal name As String, ByVal title As String, ByVal body As String) As String
+        Dim path As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), name)
+        IO.File.WriteAllText(path, "<html><head><title>" & title & "</title></head><body>" & body & "</body></html>")
+        Return path
+    End Function
+End Module
