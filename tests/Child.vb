@@ -26,12 +26,20 @@ Public Class Child
         info.EnvironmentVariables("HOME") = home
         info.EnvironmentVariables("MONO_BROWSER_ENGINE") = "webkit"
         info.EnvironmentVariables("MONO_IOMAP") = "all"
-        Using p As Process = Process.Start(info)
-            Dim output = p.StandardOutput.ReadToEndAsync()
-            Dim errors As String = p.StandardError.ReadToEnd()
+        ' Programs that the test starts inherit the output streams, so the streams are read as
+        ' they come, not to their end.
+        Dim output As New Text.StringBuilder()
+        Using p As New Process()
+            p.StartInfo = info
+            AddHandler p.OutputDataReceived, Sub(s, e) output.AppendLine(e.Data)
+            AddHandler p.ErrorDataReceived, Sub(s, e) output.AppendLine(e.Data)
+            p.Start()
+            p.BeginOutputReadLine()
+            p.BeginErrorReadLine()
             Dim finished As Boolean = p.WaitForExit(180000)
             If Not finished Then p.Kill()
-            Assert.True(finished AndAlso p.ExitCode = 0, test & " failed in its child process:" & vbLf & output.Result & errors)
+            Thread.Sleep(200)
+            Assert.True(finished AndAlso p.ExitCode = 0, test & " failed in its child process:" & vbLf & output.ToString())
         End Using
         Return True
     End Function
