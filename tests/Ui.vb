@@ -25,7 +25,7 @@ Friend Module Ui
         Dim news = WaitForm(Of MelvaVel.fWhatsNew)()
         Act(news, Sub() news.bOk.PerformClick())
         Dim main = WaitForm(Of MelvaVel.fMain)()
-        WaitUntil(main, Function() Not news.Visible AndAlso main.TabC.TabCount > 0, "the main window with a tab")
+        WaitUntil(main, Function() Not news.Visible AndAlso main.TabC.TabCount > 0 AndAlso CurrentPage(main).ReadyState = WebBrowserReadyState.Complete, "the main window with its first page")
         Return main
     End Function
 
@@ -70,15 +70,39 @@ Friend Module Ui
     End Function
 
     ''' <summary>
+    ''' Waits for the message box with this caption, reads its text and closes it with its first
+    ''' button, as a user does.
+    ''' </summary>
+    Friend Function Message(ByVal caption As String) As String
+        Dim box As Form = WaitForm(caption)
+        Dim text As String = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+        Dim buttons = CType(box.GetType().GetField("buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box), Button())
+        Act(box, Sub() buttons(0).PerformClick())
+        Return text
+    End Function
+
+    ''' <summary>
+    ''' Presses keys (xdotool's names) on the window of this form, through the X server.
+    ''' </summary>
+    Friend Sub Press(ByVal form As Form, ByVal keys As String)
+        Dim window As Long = Read(form, Function() form.Handle.ToInt64())
+        Dim xdotool As New Diagnostics.ProcessStartInfo("xdotool", "key --window " & window & " " & keys) With {.UseShellExecute = False, .RedirectStandardError = True}
+        Using p = Diagnostics.Process.Start(xdotool)
+            p.StandardError.ReadToEnd()
+            p.WaitForExit()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Types an address into the address box and presses Enter, as a user does.
     ''' </summary>
     Friend Sub Browse(ByVal main As MelvaVel.fMain, ByVal address As String)
-        Act(main, Sub()
-                      main.Activate()
-                      main.cmbAdd.Focus()
-                      main.cmbAdd.Text = address
-                      SendKeys.Send("{ENTER}")
-                  End Sub)
+        Read(main, Function()
+                       main.cmbAdd.Focus()
+                       main.cmbAdd.Text = address
+                       Return main.cmbAdd.Focused
+                   End Function)
+        Press(main, "Return")
     End Sub
 
     ''' <summary>
@@ -99,5 +123,28 @@ Friend Module Ui
         Dim path As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), name)
         IO.File.WriteAllText(path, "<html><head><title>" & title & "</title></head><body>" & body & "</body></html>")
         Return path
+    End Function
+
+    ''' <summary>
+    ''' Serves a page with this title on 127.0.0.1 and returns its address.
+    ''' </summary>
+    Friend Function Serve(ByVal title As String, Optional ByVal delay As Integer = 0) As String
+        Dim listener As New Net.HttpListener()
+        Dim port As Integer = New Random().Next(20000, 60000)
+        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Start()
+        Dim server As New Thread(Sub()
+                                     Do
+                                         Dim context = listener.GetContext()
+                                         Thread.Sleep(delay)
+                                         Dim page As Byte() = Text.Encoding.UTF8.GetBytes("<html><head><title>" & title & "</title></head><body>Served</body></html>")
+                                         context.Response.ContentType = "text/html; charset=utf-8"
+                                         context.Response.OutputStream.Write(page, 0, page.Length)
+                                         context.Response.Close()
+                                     Loop
+                                 End Sub)
+        server.IsBackground = True
+        server.Start()
+        Return "http://127.0.0.1:" & port & "/served.htm"
     End Function
 End Module
