@@ -50,7 +50,7 @@ Friend Module Ui
             End Try
             Thread.Sleep(100)
         Loop While Date.Now < until
-        Throw New TimeoutException("Waited in vain for " & what)
+        Throw New TimeoutException("Waited in vain for " & what & "; open: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name & If(f.Visible, "+", "-"))))
     End Function
 
     Friend Sub WaitUntil(ByVal ui As Control, ByVal condition As Func(Of Boolean), ByVal what As String)
@@ -61,8 +61,20 @@ Friend Module Ui
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Acts at a person's pace: Mono ends a modal dialog's loop a moment after the dialog closes.
+    ''' An exception from the action is written to the error output, which a failing test shows;
+    ''' Mono's BeginInvoke would drop it unseen.
+    ''' </summary>
     Friend Sub Act(ByVal ui As Control, ByVal action As Action)
-        ui.BeginInvoke(action)
+        Thread.Sleep(300)
+        ui.BeginInvoke(New MethodInvoker(Sub()
+                                             Try
+                                                 action()
+                                             Catch ex As Exception
+                                                 Console.Error.WriteLine(ex)
+                                             End Try
+                                         End Sub))
     End Sub
 
     Friend Function Read(Of R)(ByVal ui As Control, ByVal value As Func(Of R)) As R

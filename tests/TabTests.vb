@@ -1,0 +1,45 @@
+Public Class TabTests
+
+    <Fact>
+    Public Sub NewTabShowsTheNewTabPageWithAnEmptyAddressBox()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        Browse(main, WritePage("a.htm", "Page A", ""))
+        WaitTitle(main, "Page A")
+        Act(main, Sub() main.NewT.PerformClick())
+        WaitUntil(main, Function() main.TabC.TabCount = 2 AndAlso main.TabC.SelectedIndex = 1, "a second tab, selected")
+        WaitTitle(main, "New tab")
+        Assert.Equal("", Read(main, Function() main.cmbAdd.Text))
+        Assert.True(Read(main, Function() main.bRemT.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub SwitchingWrapsAndSelectingShowsTheTabsPageAndTheLastTabNeverCloses()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        Dim page As String = WritePage("a.htm", "Page A", "")
+        Browse(main, page)
+        WaitTitle(main, "Page A")
+        Act(main, Sub() main.NewToolStripMenuItem1.PerformClick())
+        WaitTitle(main, "New tab")
+        Act(main, Sub() main.NewTabToolStripMenuItem.PerformClick())
+        WaitUntil(main, Function() main.TabC.TabCount = 3 AndAlso main.TabC.SelectedIndex = 2, "a third tab, selected")
+        WaitTitle(main, "New tab")
+
+        Act(main, Sub() main.SwitchTabForwardToolStripMenuItem.PerformClick())
+        WaitUntil(main, Function() main.TabC.SelectedIndex = 0, "the first tab after the last")
+        Assert.Equal(New Uri(page).ToString(), Read(main, Function() main.cmbAdd.Text))
+        Assert.Equal("Page A : Alrotro WebPlaza", Read(main, Function() main.Text))
+        Act(main, Sub() main.SwitchTabBackwardToolStripMenuItem.PerformClick())
+        WaitUntil(main, Function() main.TabC.SelectedIndex = 2, "the last tab before the first")
+        Act(main, Sub() main.SwitchTabBackwardToolStripMenuItem.PerformClick())
+        WaitUntil(main, Function() main.TabC.SelectedIndex = 1, "the middle tab")
+
+        For closing As Integer = 1 To 3
+            Act(main, Sub() main.CloseTabToolStripMenuItem.PerformClick())
+        Next
+        Thread.Sleep(500)
+        Assert.Equal(1, Read(main, Function() main.TabC.TabCount))
+        Assert.False(Read(main, Function() main.bRemT.Visible))
+    End Sub
+End Class
