@@ -19,7 +19,7 @@ Public Class Child
         If inChild Then Return False
         Dim home As String = Path.Combine(Path.GetTempPath(), "webplaza-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(home)
-        Dim info As New ProcessStartInfo("mono", """" & New Uri(GetType(Child).Assembly.CodeBase).LocalPath & """ " & Path.GetFileNameWithoutExtension(file) & " " & test)
+        Dim info As New ProcessStartInfo("mono", "--debug """ & New Uri(GetType(Child).Assembly.CodeBase).LocalPath & """ " & Path.GetFileNameWithoutExtension(file) & " " & test)
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
         info.RedirectStandardError = True

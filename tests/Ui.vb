@@ -97,8 +97,19 @@ Friend Module Ui
     ''' Presses keys (xdotool's names) on the window of this form, through the X server.
     ''' </summary>
     Friend Sub Press(ByVal form As Form, ByVal keys As String)
-        Dim window As Long = Read(form, Function() form.Handle.ToInt64())
-        Dim xdotool As New Diagnostics.ProcessStartInfo("xdotool", "key --window " & window & " " & keys) With {.UseShellExecute = False, .RedirectStandardError = True}
+        XDoTool("key --window " & Read(form, Function() form.Handle.ToInt64()) & " " & keys)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks with the mouse (count times) at a point of this control, through the X server.
+    ''' </summary>
+    Friend Sub Click(ByVal control As Control, ByVal x As Integer, ByVal y As Integer, Optional ByVal count As Integer = 1)
+        Dim at As Drawing.Point = Read(control, Function() control.PointToScreen(New Drawing.Point(x, y)))
+        XDoTool("mousemove " & at.X & " " & at.Y & " click --repeat " & count & " --delay 80 1")
+    End Sub
+
+    Private Sub XDoTool(ByVal arguments As String)
+        Dim xdotool As New Diagnostics.ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardError = True}
         Using p = Diagnostics.Process.Start(xdotool)
             p.StandardError.ReadToEnd()
             p.WaitForExit()

@@ -85,6 +85,7 @@ Namespace Mono.WebKit
         ' Each load takes the next number; a result whose number is no longer the newest was stopped
         ' or overtaken by a later load, and is dropped.
         Private loadNumber As Integer
+        Private enabledSeen As Boolean = True
 
         Friend Function Handler(ByVal name As String) As [Delegate]
             Dim d As [Delegate] = Nothing
@@ -221,8 +222,18 @@ Namespace Mono.WebKit
         Public Sub Home() Implements INavigation.Home
         End Sub
 
+        ''' <summary>
+        ''' Mono's Control calls the virtual Refresh whenever a control is enabled or disabled, as
+        ''' every modal dialog does to the windows behind it, and WebBrowser.Refresh reloads. A real
+        ''' engine reloads when the program asks: a reload that comes with a change of the
+        ''' control's Enabled state is only a repaint, and is left out.
+        ''' </summary>
         Public Sub Reload() Implements INavigation.Reload
-            Go(0, True)
+            If control.Enabled <> enabledSeen Then
+                enabledSeen = control.Enabled
+            Else
+                Go(0, True)
+            End If
         End Sub
 
         Public Sub Reload(ByVal option_ As ReloadOption) Implements INavigation.Reload
