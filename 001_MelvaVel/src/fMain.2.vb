@@ -39,7 +39,7 @@ Partial Public Class fMain
                 ltitle.Text = "Loading error !"
             Else
                 Me.Text = CType(sender, WebBrowser).DocumentTitle + " : Alrotro WebPlaza"
-                TabC.SelectedTab.Text = CType(sender, WebBrowser).DocumentTitle
+                CType(sender, WebBrowser).Parent.Text = CType(sender, WebBrowser).DocumentTitle
                 ltitle.Text = CType(sender, WebBrowser).DocumentTitle
                 cmbAdd.Items.Remove(CType(sender, WebBrowser).Url.ToString())
                 cmbAdd.Items.Insert(0, CType(sender, WebBrowser).Url.ToString())
@@ -73,7 +73,7 @@ Partial Public Class fMain
             ltitle.Text = "Loading error !"
         Else
             Me.Text = CType(sender, WebBrowser).DocumentTitle + " : Alrotro WebPlaza"
-            TabC.SelectedTab.Text = CType(sender, WebBrowser).DocumentTitle
+            CType(sender, WebBrowser).Parent.Text = CType(sender, WebBrowser).DocumentTitle
             ltitle.Text = CType(sender, WebBrowser).DocumentTitle
             cmbAdd.Items.Insert(0, CType(sender, WebBrowser).Url.ToString())
         End If
