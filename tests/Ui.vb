@@ -30,7 +30,7 @@ Friend Module Ui
     End Function
 
     Friend Function WaitForm(Of T As Form)() As T
-        Return WaitFor(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible), GetType(T).Name)
+        Return WaitFor(Function() Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Visible), GetType(T).Name)
     End Function
 
     Friend Function WaitForm(ByVal caption As String) As Form

@@ -1,0 +1,49 @@
+Public Class SettingsTests
+
+    Private Shared Function Options(ByVal main As MelvaVel.fMain) As MelvaVel.fSettings
+        Act(main, Sub() main.OptionsToolStripMenuItem1.PerformClick())
+        Return WaitForm(Of MelvaVel.fSettings)()
+    End Function
+
+    <Fact>
+    Public Sub SavedTabPositionAndHiddenStatusApplyAtTheNextStart()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        Dim dialog = Options(main)
+        Assert.Equal(0, Read(dialog, Function() dialog.cmbTabPos.SelectedIndex))
+        Assert.True(Read(dialog, Function() dialog.chkStatus.Checked))
+        Assert.Equal(500D, Read(dialog, Function() dialog.nUpdate.Value))
+        Act(dialog, Sub()
+                        dialog.cmbTabPos.SelectedIndex = 1
+                        dialog.chkStatus.Checked = False
+                        dialog.nUpdate.Value = 1000
+                        dialog.bsave.PerformClick()
+                    End Sub)
+        WaitUntil(main, Function() Not dialog.Visible, "Settings to close")
+        Assert.Equal(TabAlignment.Top, Read(main, Function() main.TabC.Alignment))
+
+        Dim nextStart = OpenBrowser()
+        Assert.NotSame(main, nextStart)
+        Assert.Equal(TabAlignment.Bottom, Read(nextStart, Function() nextStart.TabC.Alignment))
+        Assert.False(Read(nextStart, Function() nextStart.lStatus.Visible))
+        Assert.True(Read(nextStart, Function() nextStart.lzone.Visible))
+        Assert.Equal(1000, Read(nextStart, Function() nextStart.tstatus.Interval))
+    End Sub
+
+    <Fact>
+    Public Sub CancelStoresNothing()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        Dim dialog = Options(main)
+        Act(dialog, Sub()
+                        dialog.cmbTabPos.SelectedIndex = 3
+                        dialog.chkTitle.Checked = False
+                        dialog.chkFull.Checked = True
+                        dialog.bcan.PerformClick()
+                    End Sub)
+        WaitUntil(main, Function() Not dialog.Visible, "Settings to close")
+        Assert.Equal(0, Read(main, Function() MelvaVel.My.MySettings.Default.TabPos))
+        Assert.True(Read(main, Function() MelvaVel.My.MySettings.Default.ShwTitle))
+        Assert.False(Read(main, Function() MelvaVel.My.MySettings.Default.FullS))
+    End Sub
+End Class
