@@ -170,4 +170,29 @@ Friend Module Ui
         server.Start()
         Return "http://127.0.0.1:" & port & "/served.htm"
     End Function
+
+    ''' <summary>
+    ''' The command lines of the help viewers that run within the seconds given, read from /proc;
+    ''' each is stopped.
+    ''' </summary>
+    Friend Function HelpViewers(Optional ByVal seconds As Integer = 10) As List(Of String)
+        Dim found As New List(Of String)
+        Dim until As Date = Date.Now.AddSeconds(seconds)
+        Do While found.Count = 0 AndAlso Date.Now < until
+            Thread.Sleep(200)
+            For Each folder As String In IO.Directory.GetDirectories("/proc")
+                Dim line As String = ""
+                Try
+                    line = IO.File.ReadAllText(folder & "/cmdline").Replace(ChrW(0), " ")
+                Catch ex As IO.IOException
+                Catch ex As UnauthorizedAccessException
+                End Try
+                If line.Contains("Help Desk/Help.exe") Then
+                    found.Add(line.Trim())
+                    Diagnostics.Process.GetProcessById(CInt(IO.Path.GetFileName(folder))).Kill()
+                End If
+            Next
+        Loop
+        Return found
+    End Function
 End Module

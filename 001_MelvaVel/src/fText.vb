@@ -2,10 +2,10 @@ Option Explicit On
 Public Class fText
 
     ''' <summary>
-    ''' KeyPreview is on, so any key pressed anywhere in the dialog launches help.
+    ''' KeyPreview is on, so F1 pressed anywhere in the dialog launches help.
     ''' </summary>
     Private Sub fText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        bhelp_Click(sender, e)
+        If e.KeyCode = Keys.F1 Then bhelp_Click(sender, e)
     End Sub
 
     Private Sub fText_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -226,11 +226,13 @@ Namespace Mono.WebKit
         ''' Mono's Control calls the virtual Refresh whenever a control is enabled or disabled, as
         ''' every modal dialog does to the windows behind it, and WebBrowser.Refresh reloads. A real
         ''' engine reloads when the program asks: a reload that comes with a change of the
-        ''' control's Enabled state is only a repaint, and is left out.
+        ''' control's Enabled state is only a repaint, and is left out. The page stays, so the
+        ''' WebBrowser, which Refresh had marked as loading, is told that its document is ready.
         ''' </summary>
         Public Sub Reload() Implements INavigation.Reload
             If control.Enabled <> enabledSeen Then
                 enabledSeen = control.Enabled
+                If page IsNot Nothing Then GetType(WebBrowserBase).GetField("documentReady", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(control, True)
             Else
                 Go(0, True)
             End If
