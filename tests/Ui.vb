@@ -108,7 +108,16 @@ Friend Module Ui
         XDoTool("mousemove " & at.X & " " & at.Y & " click --repeat " & count & " --delay 80 1")
     End Sub
 
+    ''' <summary>
+    ''' Presses the mouse at a point of this control, moves it by dx, dy and releases it.
+    ''' </summary>
+    Friend Sub Drag(ByVal control As Control, ByVal x As Integer, ByVal y As Integer, ByVal dx As Integer, ByVal dy As Integer)
+        Dim at As Drawing.Point = Read(control, Function() control.PointToScreen(New Drawing.Point(x, y)))
+        XDoTool("mousemove " & at.X & " " & at.Y & " mousedown 1 mousemove " & (at.X + dx) & " " & (at.Y + dy) & " mouseup 1")
+    End Sub
+
     Private Sub XDoTool(ByVal arguments As String)
+        Thread.Sleep(300)
         Dim xdotool As New Diagnostics.ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardError = True}
         Using p = Diagnostics.Process.Start(xdotool)
             p.StandardError.ReadToEnd()
