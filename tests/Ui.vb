@@ -116,6 +116,13 @@ Friend Module Ui
         XDoTool("mousemove " & at.X & " " & at.Y & " mousedown 1 mousemove " & (at.X + dx) & " " & (at.Y + dy) & " mouseup 1")
     End Sub
 
+    ''' <summary>
+    ''' Moves the mouse to a point of the screen.
+    ''' </summary>
+    Friend Sub MoveMouse(ByVal x As Integer, ByVal y As Integer)
+        XDoTool("mousemove " & x & " " & y)
+    End Sub
+
     Private Sub XDoTool(ByVal arguments As String)
         Thread.Sleep(300)
         Dim xdotool As New Diagnostics.ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardError = True}
