@@ -47,6 +47,11 @@ Public Class Child
     <STAThread>
     Public Shared Function Main(ByVal args As String()) As Integer
         inChild = True
+        ' An exception that escapes the programs' handlers fails the test, with its stack.
+        AddHandler Application.ThreadException, Sub(sender, e)
+                                                    Console.Error.WriteLine(e.Exception)
+                                                    Environment.Exit(1)
+                                                End Sub
         Dim type As Type = GetType(Child).Assembly.GetType("WebPlaza.Tests." & args(0))
         Try
             type.GetMethod(args(1)).Invoke(Activator.CreateInstance(type), Nothing)

@@ -116,6 +116,8 @@ Partial Public Class fMain
         Dim bmp As New Bitmap(pagesize.Width, pagesize.Height, gr)
         Dim grB As Graphics = Graphics.FromImage(bmp)
         grB.CopyFromScreen(Me.Left + TabC.Left, Me.Top + TabC.Top + 25, 0, 0, pagesize)
+        grB.Dispose()
+        gr.Dispose()
         TabC.SelectedTab.BackgroundImage = bmp
         tPaint.Enabled = False
     End Sub
