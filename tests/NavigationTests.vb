@@ -24,6 +24,13 @@ Public Class NavigationTests
         Assert.Equal(served, history(0))
         Assert.Equal(New Uri(file).ToString(), history(1))
         Assert.Contains(served, Read(main, Function() main.cmbAdd.AutoCompleteCustomSource.Cast(Of String)().ToList()))
+
+        ' A page visited again moves to the top of the history and stays there once.
+        Browse(main, file)
+        WaitTitle(main, "First page")
+        history = Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList())
+        Assert.Equal({New Uri(file).ToString(), served}, history.Take(2))
+        Assert.Single(history, New Uri(file).ToString())
     End Sub
 
     <Fact>

@@ -13,6 +13,14 @@ Public Class SettingsTests
         Assert.Equal(0, Read(dialog, Function() dialog.cmbTabPos.SelectedIndex))
         Assert.True(Read(dialog, Function() dialog.chkStatus.Checked))
         Assert.Equal(500D, Read(dialog, Function() dialog.nUpdate.Value))
+        Act(dialog, Sub() dialog.bZColour.PerformClick())
+        Dim colours = WaitForm("Color")
+        Dim part = Function(name As String) GetType(ColorDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog.ColorD)
+        Act(colours, Sub()
+                         CType(part("selectedColorPanel"), Panel).BackColor = Drawing.Color.Red
+                         CType(part("okButton"), Button).PerformClick()
+                     End Sub)
+        WaitUntil(dialog, Function() dialog.bZColour.BackColor.ToArgb() = Drawing.Color.Red.ToArgb(), "the zone colour chosen")
         Act(dialog, Sub()
                         dialog.cmbTabPos.SelectedIndex = 1
                         dialog.chkStatus.Checked = False
@@ -27,6 +35,7 @@ Public Class SettingsTests
         Assert.Equal(TabAlignment.Bottom, Read(nextStart, Function() nextStart.TabC.Alignment))
         Assert.False(Read(nextStart, Function() nextStart.lStatus.Visible))
         Assert.True(Read(nextStart, Function() nextStart.lzone.Visible))
+        Assert.Equal(Drawing.Color.Red.ToArgb(), Read(nextStart, Function() nextStart.lzone.ForeColor.ToArgb()))
         Assert.Equal(1000, Read(nextStart, Function() nextStart.tstatus.Interval))
     End Sub
 
