@@ -44,9 +44,18 @@ Public Class Child
         Return True
     End Function
 
+    ''' <summary>
+    ''' The child leaves at once when the test or the program (End) ends it: Mono's shutdown would
+    ''' finalize the X-bound drawing objects that are still open, and can crash on them.
+    ''' </summary>
+    <Runtime.InteropServices.DllImport("libc", EntryPoint:="_exit")>
+    Private Shared Sub LeaveAtOnce(ByVal code As Integer)
+    End Sub
+
     <STAThread>
     Public Shared Function Main(ByVal args As String()) As Integer
         inChild = True
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(sender, e) LeaveAtOnce(Environment.ExitCode)
         ' An exception that escapes the programs' handlers fails the test, with its stack.
         AddHandler Application.ThreadException, Sub(sender, e)
                                                     Console.Error.WriteLine(e.Exception)

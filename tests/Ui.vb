@@ -203,7 +203,7 @@ Friend Module Ui
                 Catch ex As IO.IOException
                 Catch ex As UnauthorizedAccessException
                 End Try
-                If line.Contains("Help Desk/Help.exe") Then
+                If line.Contains(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Help Desk", "Help.exe")) Then
                     found.Add(line.Trim())
                     Diagnostics.Process.GetProcessById(CInt(IO.Path.GetFileName(folder))).Kill()
                 End If
