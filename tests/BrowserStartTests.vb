@@ -21,7 +21,7 @@ Public Class BrowserStartTests
     End Sub
 
     <Fact>
-    Public Sub TheGateCountsUsagesAndRefusesTheDemoAfterFifteen()
+    Public Sub TheGateCountsEachUsage()
         If Child.Spawned() Then Return
         Dim main = OpenBrowser()
         Start(GetType(MelvaVel.fMain))
