@@ -92,6 +92,6 @@ Public Class CustomizeTests
         WaitUntil(main, Function() Not options.Visible, "Customize to close")
         Assert.False(Read(main, Function() MelvaVel.My.MySettings.Default.sound))
         Assert.Equal("http://www.home-page.example", Read(main, Function() MelvaVel.My.MySettings.Default.Home))
-        Assert.Empty(Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList()))
+        Assert.Empty(StoredHistory(main))
     End Sub
 End Class

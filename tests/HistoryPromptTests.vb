@@ -19,7 +19,7 @@ Public Class HistoryPromptTests
         Dim ask = Prompt(main)
         Act(ask, Sub() ask.Button2.PerformClick())
         WaitUntil(main, Function() Not ask.Visible, "the prompt to close")
-        Assert.Empty(Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList()))
+        Assert.Empty(StoredHistory(main))
         Assert.Equal(0, Read(main, Function() main.cmbAdd.Items.Count))
     End Sub
 

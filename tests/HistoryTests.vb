@@ -28,7 +28,7 @@ Public Class HistoryTests
         Browse(main, WritePage("a.htm", "Page A", ""))
         WaitTitle(main, "Page A")
         Dim history = OpenHistory(main)
-        Dim stored = Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList())
+        Dim stored = StoredHistory(main)
         Assert.Equal(stored, Listed(history))
 
         Act(history, Sub() history.bEdit.PerformClick())
@@ -48,7 +48,7 @@ Public Class HistoryTests
 
         Act(history, Sub() history.Bsave.PerformClick())
         WaitUntil(main, Function() Not history.Visible, "History to close")
-        Assert.Equal(kept, Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList()))
+        Assert.Equal(kept, StoredHistory(main))
         Assert.Equal(kept, Read(main, Function() main.cmbAdd.Items.Cast(Of String)().ToList()))
         Assert.Equal(kept, Read(main, Function() main.cmbAdd.AutoCompleteCustomSource.Cast(Of String)().ToList()))
     End Sub
@@ -81,7 +81,7 @@ Public Class HistoryTests
         history = OpenHistory(main)
         Act(history, Sub() history.BDelHis.PerformClick())
         WaitUntil(history, Function() history.ListB.Items.Count = 0, "an empty list")
-        Assert.Empty(Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList()))
+        Assert.Empty(StoredHistory(main))
         Assert.Equal(0, Read(main, Function() main.cmbAdd.AutoCompleteCustomSource.Count))
     End Sub
 

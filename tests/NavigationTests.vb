@@ -20,7 +20,7 @@ Public Class NavigationTests
         WaitUntil(main, Function() main.lzone.Text = "Internet", "the zone of a served page")
         Assert.Equal(served, Read(main, Function() main.cmbAdd.Text))
         Assert.Equal("Done", Read(main, Function() main.lStatus.Text))
-        Dim history = Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList())
+        Dim history = StoredHistory(main)
         Assert.Equal(served, history(0))
         Assert.Equal(New Uri(file).ToString(), history(1))
         Assert.Contains(served, Read(main, Function() main.cmbAdd.AutoCompleteCustomSource.Cast(Of String)().ToList()))
@@ -28,7 +28,7 @@ Public Class NavigationTests
         ' A page visited again moves to the top of the history and stays there once.
         Browse(main, file)
         WaitTitle(main, "First page")
-        history = Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList())
+        history = StoredHistory(main)
         Assert.Equal({New Uri(file).ToString(), served}, history.Take(2))
         Assert.Single(history, New Uri(file).ToString())
     End Sub

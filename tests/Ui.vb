@@ -151,6 +151,13 @@ Friend Module Ui
         WaitUntil(main, Function() main.TabC.SelectedTab.Text = title AndAlso CurrentPage(main).ReadyState = WebBrowserReadyState.Complete, "the page " & title)
     End Sub
 
+    ''' <summary>
+    ''' The history list as the browser stores it (the setting HistoryList).
+    ''' </summary>
+    Friend Function StoredHistory(ByVal main As MelvaVel.fMain) As List(Of String)
+        Return Read(main, Function() MelvaVel.My.MySettings.Default.HistoryList.Cast(Of String)().ToList())
+    End Function
+
     Friend Function CurrentPage(ByVal main As MelvaVel.fMain) As WebBrowser
         Return CType(main.TabC.SelectedTab.Controls(0), WebBrowser)
     End Function
