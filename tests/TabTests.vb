@@ -42,4 +42,38 @@ Public Class TabTests
         Assert.Equal(1, Read(main, Function() main.TabC.TabCount))
         Assert.False(Read(main, Function() main.bRemT.Visible))
     End Sub
+
+    <Fact>
+    Public Sub ClosingTheLastTabWhileItsPageHasTheFocusKeepsTheBrowser()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        Act(main, Sub() main.NewT.PerformClick())
+        WaitTitle(main, "New tab")
+        Dim page = CurrentPage(main)
+        Click(page, 100, 100)
+        WaitUntil(main, Function() page.Focused, "the page focused")
+        Press(main, "ctrl+w")
+        WaitUntil(main, Function() main.TabC.TabCount = 1 AndAlso main.TabC.SelectedIndex = 0 AndAlso Not main.bRemT.Visible, "the first tab left")
+        Thread.Sleep(1000)
+        Assert.Same(main.TabC.TabPages(0), Read(main, Function() main.TabC.SelectedTab))
+    End Sub
+
+    <Fact>
+    Public Sub ABlankNewTabFromTheFocusedAddressBoxKeepsThePage()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        MelvaVel.My.MySettings.Default.TabType = 2
+        Dim page As String = New Uri(WritePage("a.htm", "Page A", "")).ToString()
+        Browse(main, page)
+        WaitTitle(main, "Page A")
+        Click(main.cmbAdd, 20, 10)
+        WaitUntil(main, Function() main.cmbAdd.Focused AndAlso main.cmbAdd.SelectedIndex >= 0, "the page's address chosen in the focused box")
+        Press(main, "ctrl+t")
+        WaitUntil(main, Function() main.TabC.TabCount = 2 AndAlso main.TabC.SelectedIndex = 1, "a second tab, selected")
+        Thread.Sleep(1000)
+        Assert.Equal("", Read(main, Function() main.cmbAdd.Text))
+        Assert.Equal("Untitled", Read(main, Function() main.TabC.SelectedTab.Text))
+        Assert.Equal("Page A", Read(main, Function() main.TabC.TabPages(0).Text))
+        Assert.Equal(page, Read(main, Function() CType(main.TabC.TabPages(0).Controls(0), WebBrowser).Url.ToString()))
+    End Sub
 End Class

@@ -52,6 +52,9 @@ Partial Public Class fMain
         If TabC.Controls.Count = 1 Then
             bRemT.Visible = False
         Else
+            ' The tab control takes the focus first: Mono moves the focus from a removed page
+            ' through the tab control's old selected index.
+            TabC.Focus()
             TabC.Controls.Remove(TabC.SelectedTab)
             ' Selecting each remaining tab in turn leaves the last tab selected after a removal.
             For Each x As TabPage In TabC.Controls
@@ -161,8 +164,8 @@ Partial Public Class fMain
     End Sub
     Private Sub cmbAdd_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAdd.SelectedValueChanged
         ' Only a selection made by the user navigates. Changes made in code while the box is
-        ' unfocused are ignored.
-        If cmbAdd.Focused = True Then
+        ' unfocused, or that leave no item selected, are ignored.
+        If cmbAdd.Focused = True And cmbAdd.SelectedItem IsNot Nothing Then
             ' Each tab holds exactly one WebBrowser from NewT_Click. Any other control type on the
             ' tab would make the typed loop throw.
             For Each web As WebBrowser In TabC.SelectedTab.Controls
