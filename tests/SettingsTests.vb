@@ -55,4 +55,43 @@ Public Class SettingsTests
         Assert.True(Read(main, Function() MelvaVel.My.MySettings.Default.ShwTitle))
         Assert.False(Read(main, Function() MelvaVel.My.MySettings.Default.FullS))
     End Sub
+
+    <Fact>
+    Public Sub TheHomePageAndTheHistoryAreStoredForTheNextStart()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        Browse(main, WritePage("home.htm", "My home", ""))
+        WaitTitle(main, "My home")
+        Act(main, Sub() main.CustomizeToolStripMenuItem1.PerformClick())
+        Dim options = WaitForm(Of MelvaVel.fCustome)()
+        Act(options, Sub()
+                         options.bcurrent.PerformClick()
+                         options.bsave.PerformClick()
+                     End Sub)
+        WaitUntil(main, Function() Not options.Visible, "Customize to close")
+        Act(main, Sub() main.HistoryToolStripMenuItem1.PerformClick())
+        Dim history = WaitForm(Of MelvaVel.fHistory)()
+        Act(history, Sub() history.bAdd.PerformClick())
+        Dim dialog = WaitForm(Of MelvaVel.fAddText)()
+        Act(dialog, Sub()
+                        dialog.tURL.Text = "http://added.example/"
+                        dialog.bOk.PerformClick()
+                    End Sub)
+        WaitUntil(history, Function() history.ListB.Items.Contains("http://added.example/"), "the address in the list")
+        Act(history, Sub() history.Bsave.PerformClick())
+        WaitUntil(main, Function() Not history.Visible, "History to close")
+
+        ' The next start reads the settings from their file, as a new process does.
+        MelvaVel.My.MySettings.Default.Reload()
+        Start(GetType(MelvaVel.fMain))
+        Dim gate = WaitFor(Function() Application.OpenForms.OfType(Of MelvaVel.fReg)().FirstOrDefault(Function(f) f.Visible AndAlso f.lPre.Text = "1 of 15"), "the gate counting one usage")
+        Act(gate, Sub() gate.bsave.PerformClick())
+        Dim news = WaitForm(Of MelvaVel.fWhatsNew)()
+        Act(news, Sub() news.bOk.PerformClick())
+        Dim nextStart = WaitFor(Function() Application.OpenForms.OfType(Of MelvaVel.fMain)().FirstOrDefault(Function(f) f.Visible AndAlso f IsNot main), "the next main window")
+        WaitTitle(nextStart, "My home")
+        Act(nextStart, Sub() nextStart.HistoryToolStripMenuItem1.PerformClick())
+        history = WaitForm(Of MelvaVel.fHistory)()
+        Assert.Contains("http://added.example/", Read(history, Function() history.ListB.Items.Cast(Of String)().ToList()))
+    End Sub
 End Class
