@@ -94,4 +94,21 @@ Public Class CustomizeTests
         Assert.Equal("http://www.home-page.example", Read(main, Function() MelvaVel.My.MySettings.Default.Home))
         Assert.Empty(StoredHistory(main))
     End Sub
+
+    <Fact>
+    Public Sub UseCurrentMakesTheCurrentPageTheNewTabsPage()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        Browse(main, WritePage("a.htm", "Page A", ""))
+        WaitTitle(main, "Page A")
+        Dim options = Customize(main)
+        Assert.False(Read(options, Function() options.btcurr.Enabled))
+        Save(main, options, Sub()
+                                options.rbtabcuastome.Checked = True
+                                options.btcurr.PerformClick()
+                            End Sub)
+        Act(main, Sub() main.NewT.PerformClick())
+        WaitUntil(main, Function() main.TabC.TabCount = 2, "a new tab")
+        WaitTitle(main, "Page A")
+    End Sub
 End Class

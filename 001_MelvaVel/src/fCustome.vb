@@ -76,6 +76,11 @@ Public Class fCustome
 
     End Sub
 
+    Private Sub btcurr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btcurr.Click
+        cmbtadd.Text = fMain.cmbAdd.Text
+        rbtabcuastome.Checked = True
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btbrowse.Click
         If OpenD.ShowDialog = Windows.Forms.DialogResult.OK Then
             cmbtadd.Text = OpenD.FileName
