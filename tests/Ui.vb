@@ -123,14 +123,24 @@ Friend Module Ui
         XDoTool("mousemove " & x & " " & y)
     End Sub
 
-    Private Sub XDoTool(ByVal arguments As String)
+    Private Function XDoTool(ByVal arguments As String) As String
         Thread.Sleep(300)
-        Dim xdotool As New Diagnostics.ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardError = True}
-        Using p = Diagnostics.Process.Start(xdotool)
+        Dim command As New Diagnostics.ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True}
+        Using p = Diagnostics.Process.Start(command)
+            Dim output As String = p.StandardOutput.ReadToEnd()
             p.StandardError.ReadToEnd()
             p.WaitForExit()
+            Return output
         End Using
-    End Sub
+    End Function
+
+    ''' <summary>
+    ''' Where the X server shows these controls (their windows' places and sizes on the screen):
+    ''' what a user sees, which Mono's Bounds do not always tell.
+    ''' </summary>
+    Friend Function OnScreen(ByVal ParamArray controls As Control()) As String
+        Return String.Join(" | ", controls.Select(Function(c) c.Name & ": " & String.Join(" ", XDoTool("getwindowgeometry " & Read(c, Function() c.Handle.ToInt64())).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Skip(1))))
+    End Function
 
     ''' <summary>
     ''' Types an address into the address box and presses Enter, as a user does.

@@ -261,9 +261,6 @@ Partial Public Class fMain
         ltitle.ForeColor = My.Settings.TColur
         lzone.ForeColor = My.Settings.ZColour
         lStatus.ForeColor = My.Settings.Scolour
-        If My.Settings.FullS = True Then
-            bFull_Click(sender, e)
-        End If
         If My.Settings.WhtsNew = True Then
 
         End If
@@ -502,11 +499,13 @@ Partial Public Class fMain
         bMin.Visible = False
         bFull.Visible = False
         TabC.Visible = False
-        ' The anchors, window state and sizes are saved in tabL, conl, wins and the text boxes
-        ' before docking changes them.
+        ' The anchors, window state, places and sizes are saved in tabL, conl, wins, tabP, conP
+        ' and the text boxes before docking changes them.
         tabL = TabC.Anchor
         conl = pcontrol.Anchor
         wins = Me.WindowState
+        tabP = TabC.Location
+        conP = pcontrol.Location
         tW.Text = TabC.Width
         tH.Text = TabC.Height
         cW.Text = pcontrol.Width

@@ -75,13 +75,17 @@ Partial Public Class fMain
         bMax.Visible = True
         bMin.Visible = True
         bFull.Visible = True
-        TabC.Dock = DockStyle.None
+        ' Anchoring first undocks at the docked bounds: Mono's undocking alone takes back the
+        ' bounds of before without moving the windows, which the places and sizes below then do.
         TabC.Anchor = tabL
-        pcontrol.Dock = DockStyle.None
+        TabC.Dock = DockStyle.None
         pcontrol.Anchor = conl
+        pcontrol.Dock = DockStyle.None
 
         bFull2.Visible = False
         WindowState = wins
+        TabC.Location = tabP
+        pcontrol.Location = conP
         ' The sizes come from the text of tW, tH, cW and cH by implicit conversion to Integer.
         ' Text that is not a number throws InvalidCastException here.
         TabC.Width = tW.Text
@@ -483,6 +487,9 @@ Partial Public Class fMain
     Private Sub tmrStartup_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrStartup.Tick
         ' Disabled first so the startup checks run only once.
         tmrStartup.Enabled = False
+        If My.Settings.FullS = True Then
+            bFull_Click(sender, e)
+        End If
         If My.Settings.WhtsNew = True Then
             fWhatsNew.ShowDialog()
         End If

@@ -52,6 +52,8 @@ Partial Public Class fMain
     ''' </summary>
     Dim tabL As AnchorStyles
     Dim conl As AnchorStyles
+    Dim tabP As Point
+    Dim conP As Point
     Dim wins As FormWindowState
     ''' <summary>
     ''' Friend, so other code in the assembly can set it. It is False for every new instance until
