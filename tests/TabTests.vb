@@ -25,6 +25,11 @@ Public Class TabTests
         Act(main, Sub() main.NewTabToolStripMenuItem.PerformClick())
         WaitUntil(main, Function() main.TabC.TabCount = 3 AndAlso main.TabC.SelectedIndex = 2, "a third tab, selected")
         WaitTitle(main, "New tab")
+        ' A dialog disables the window behind it, and Mono then refreshes the pages.
+        Act(main, Sub() main.AboutToolStripMenuItem1.PerformClick())
+        Dim about = WaitForm(Of MelvaVel.fAbout)()
+        Act(about, Sub() about.Close())
+        WaitUntil(main, Function() Not about.Visible, "About to close")
 
         Act(main, Sub() main.SwitchTabForwardToolStripMenuItem.PerformClick())
         WaitUntil(main, Function() main.TabC.SelectedIndex = 0, "the first tab after the last")

@@ -227,12 +227,16 @@ Namespace Mono.WebKit
         ''' every modal dialog does to the windows behind it, and WebBrowser.Refresh reloads. A real
         ''' engine reloads when the program asks: a reload that comes with a change of the
         ''' control's Enabled state is only a repaint, and is left out. The page stays, so the
-        ''' WebBrowser, which Refresh had marked as loading, is told that its document is ready.
+        ''' WebBrowser, which Refresh had marked as loading, is told that its document is ready, and
+        ''' gets back the document that Refresh dropped, which its DocumentTitle reads.
         ''' </summary>
         Public Sub Reload() Implements INavigation.Reload
             If control.Enabled <> enabledSeen Then
                 enabledSeen = control.Enabled
-                If page IsNot Nothing Then GetType(WebBrowserBase).GetField("documentReady", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(control, True)
+                If page IsNot Nothing Then
+                    GetType(WebBrowserBase).GetField("documentReady", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(control, True)
+                    Dim document As HtmlDocument = CType(control, System.Windows.Forms.WebBrowser).Document
+                End If
             Else
                 Go(0, True)
             End If
