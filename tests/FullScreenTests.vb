@@ -50,7 +50,8 @@ Public Class FullScreenTests
         MelvaVel.My.MySettings.Default.FullS = True
         Dim main = OpenBrowser()
         WaitFullScreen(main)
-        Act(main, Sub() main.ToolStripMenuItem15.PerformClick())
+        Press(main, "F4")
+        WaitUntil(main, Function() main.pcontrol.Visible, "the control panel back")
         Act(main, Sub() main.bFull2.PerformClick())
         WaitWindowed(main)
         Assert.Equal(windowed, Layout(main))

@@ -487,9 +487,6 @@ Partial Public Class fMain
     Private Sub tmrStartup_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrStartup.Tick
         ' Disabled first so the startup checks run only once.
         tmrStartup.Enabled = False
-        If My.Settings.FullS = True Then
-            bFull_Click(sender, e)
-        End If
         If My.Settings.WhtsNew = True Then
             fWhatsNew.ShowDialog()
         End If
@@ -501,6 +498,10 @@ Partial Public Class fMain
                 fHystoryMsg.ShowDialog()
                 My.Settings.Save()
             End If
+        End If
+        ' Full screen comes last, so the window that it shows again keeps the keyboard.
+        If My.Settings.FullS = True Then
+            bFull_Click(sender, e)
         End If
     End Sub
 
