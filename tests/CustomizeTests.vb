@@ -1,11 +1,11 @@
 Public Class CustomizeTests
 
-    Private Shared Function Customize(ByVal main As MelvaVel.fMain) As MelvaVel.fCustome
+    Friend Shared Function Customize(ByVal main As MelvaVel.fMain) As MelvaVel.fCustome
         Act(main, Sub() main.CustomizeToolStripMenuItem1.PerformClick())
         Return WaitForm(Of MelvaVel.fCustome)()
     End Function
 
-    Private Shared Sub Save(ByVal main As MelvaVel.fMain, ByVal options As MelvaVel.fCustome, ByVal choose As Action)
+    Friend Shared Sub Save(ByVal main As MelvaVel.fMain, ByVal options As MelvaVel.fCustome, ByVal choose As Action)
         Act(options, Sub()
                          choose()
                          options.bsave.PerformClick()

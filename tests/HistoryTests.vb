@@ -1,11 +1,11 @@
 Public Class HistoryTests
 
-    Private Shared Function OpenHistory(ByVal main As MelvaVel.fMain) As MelvaVel.fHistory
+    Friend Shared Function OpenHistory(ByVal main As MelvaVel.fMain) As MelvaVel.fHistory
         Act(main, Sub() main.HistoryToolStripMenuItem1.PerformClick())
         Return WaitForm(Of MelvaVel.fHistory)()
     End Function
 
-    Private Shared Function AddressDialog(ByVal history As MelvaVel.fHistory, ByVal button As Button, ByVal address As String) As String
+    Friend Shared Function AddressDialog(ByVal history As MelvaVel.fHistory, ByVal button As Button, ByVal address As String) As String
         Act(history, Sub() button.PerformClick())
         Dim dialog = WaitForm(Of MelvaVel.fAddText)()
         Dim title As String = Read(dialog, Function() dialog.lTitle.Text)
