@@ -49,6 +49,25 @@ Public Class TabTests
     End Sub
 
     <Fact>
+    Public Sub ClosingATabWhileItsPageLoadsLeavesTheShownTabsTitleAndTheHistoryAlone()
+        If Child.Spawned() Then Return
+        Dim main = OpenBrowser()
+        Browse(main, WritePage("a.htm", "Page A", ""))
+        WaitTitle(main, "Page A")
+        Act(main, Sub() main.NewT.PerformClick())
+        WaitTitle(main, "New tab")
+        Dim slow As String = Serve("Slow page", 3000)
+        Browse(main, slow)
+        WaitUntil(main, Function() main.pprogress.Visible, "the slow page loading")
+        Act(main, Sub() main.CloseTabToolStripMenuItem.PerformClick())
+        WaitUntil(main, Function() main.TabC.TabCount = 1, "one tab left")
+        Thread.Sleep(5000)
+        Assert.Equal("Page A : Alrotro WebPlaza", Read(main, Function() main.Text))
+        Assert.Equal("Page A", Read(main, Function() main.ltitle.Text))
+        Assert.DoesNotContain(slow, StoredHistory(main))
+    End Sub
+
+    <Fact>
     Public Sub ClosingTheLastTabWhileItsPageHasTheFocusKeepsTheBrowser()
         If Child.Spawned() Then Return
         Dim main = OpenBrowser()

@@ -55,7 +55,10 @@ Partial Public Class fMain
             ' The tab control takes the focus first: Mono moves the focus from a removed page
             ' through the tab control's old selected index.
             TabC.Focus()
+            Dim closed As TabPage = TabC.SelectedTab
             TabC.Controls.Remove(TabC.SelectedTab)
+            ' Disposing the browser stops its engine, so a page still loading raises no events.
+            closed.Dispose()
             ' Selecting each remaining tab in turn leaves the last tab selected after a removal.
             For Each x As TabPage In TabC.Controls
                 TabC.SelectedTab = x

@@ -15,10 +15,14 @@ Public Class fTabs
             ' The thumbnail's Name equals its TabPage's Name, so selecting by name and then
             ' removing SelectedTab removes exactly that page.
             fMain.TabC.SelectTab(CType(sender, Button).Name)
+            Dim closed As TabPage = fMain.TabC.SelectedTab
             fMain.TabC.Controls.Remove(fMain.TabC.SelectedTab)
+            closed.Dispose()
             ' The sender sits inside its holder panel, so removing the parent drops both the
-            ' thumbnail and its close button.
+            ' thumbnail and its close button, and disposing it frees them.
+            Dim holder As Control = CType(sender, Button).Parent
             FlowP.Controls.Remove(CType(sender, Button).Parent)
+            holder.Dispose()
         End If
         Me.UseWaitCursor = False
     End Sub
