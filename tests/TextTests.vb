@@ -40,6 +40,14 @@ Public Class TextTests
         PageWithText(main)
         Act(main, Sub() main.ToolStripMenuItem16.PerformClick())
         WaitUntil(main, Function() Clipboard.GetText() = "Hello world & more", "the page text on the clipboard")
+        ' A page that could not be loaded has no text to copy: the clipboard keeps what it held.
+        Browse(main, "http://127.0.0.1:9/nothing.htm")
+        WaitTitle(main, "Loading error !")
+        Read(main, Function()
+                       main.ToolStripMenuItem16.PerformClick()
+                       Return True
+                   End Function)
+        Assert.Equal("Hello world & more", Read(main, Function() Clipboard.GetText()))
         Act(main, Sub() main.SelectAllToolStripMenuItem1.PerformClick())
         Dim text = WaitForm(Of MelvaVel.fText)()
         Assert.Equal(Read(text, Function() text.tBody.TextLength), Read(text, Function() text.tBody.SelectionLength))

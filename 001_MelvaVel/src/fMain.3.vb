@@ -326,9 +326,13 @@ Partial Public Class fMain
     End Sub
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
         For Each w As WebBrowser In TabC.SelectedTab.Controls
-            ' SetText throws on a Nothing or empty string, so an empty page leaves the clipboard
-            ' unchanged only by failing.
-            My.Computer.Clipboard.SetText(w.Document.ActiveElement.OuterText)
+            Try
+                ' A page that has not loaded has no Document, and SetText throws on a Nothing or
+                ' empty string; either leaves the clipboard unchanged.
+                My.Computer.Clipboard.SetText(w.Document.ActiveElement.OuterText)
+            Catch ex As Exception
+
+            End Try
         Next
     End Sub
 
