@@ -8,16 +8,16 @@ Public Class fAbout
     Dim Size As Double = My.Application.Info.WorkingSet
     If (Size < 1024) Then
       lSize.Text = Size.ToString
-      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " Bytes"
+      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " Bytes" Else lSize.Text = ": " & lSize.Text & " Bytes"
     ElseIf (Size < 1048576) Then
       Size = Size / 1024
       lSize.Text = Size.ToString
-      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " KB"
+      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " KB" Else lSize.Text = ": " & lSize.Text & " KB"
     ElseIf (Size < 1073741824) Then
       ' Example: 3,500,000 bytes / 1048576 = 3.33786..., shown as ": 3.337 MB".
       Size = Size / 1048576
       lSize.Text = Size.ToString
-      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " MB"
+      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " MB" Else lSize.Text = ": " & lSize.Text & " MB"
     Else
       Size = Size / 1073741824
       lSize.Text = Size.ToString
@@ -29,6 +29,8 @@ Public Class fAbout
         Else
           lSize.Text = ": " & lSize.Text.Remove(lSize.Text.IndexOf("."), lSize.Text.Length - lSize.Text.IndexOf(".")) & " GB"
         End If
+      Else
+        lSize.Text = ": " & lSize.Text & " GB"
       End If
     End If
   End Sub
@@ -53,15 +55,15 @@ Public Class fAbout
     Dim Size As Double = My.Application.Info.WorkingSet
     If (Size < 1024) Then
       lSize.Text = Size.ToString
-      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " Bytes"
+      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " Bytes" Else lSize.Text = ": " & lSize.Text & " Bytes"
     ElseIf (Size < 1048576) Then
       Size = Size / 1024
       lSize.Text = Size.ToString
-      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " KB"
+      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " KB" Else lSize.Text = ": " & lSize.Text & " KB"
     ElseIf (Size < 1073741824) Then
       Size = Size / 1048576
       lSize.Text = Size.ToString
-      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " MB"
+      If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " MB" Else lSize.Text = ": " & lSize.Text & " MB"
     Else
       Size = Size / 1073741824
       lSize.Text = Size.ToString
@@ -71,13 +73,17 @@ Public Class fAbout
         Else
           lSize.Text = ": " & lSize.Text.Remove(lSize.Text.IndexOf("."), lSize.Text.Length - lSize.Text.IndexOf(".")) & " GB"
         End If
+      Else
+        lSize.Text = ": " & lSize.Text & " GB"
       End If
     End If
     Dim Icono As Icon = System.Drawing.Icon.ExtractAssociatedIcon(Application.ExecutablePath)
     pIcon.BackgroundImage = Icono.ToBitmap
+    Icono.Dispose()
     ' Uses the image in the OK icon resource whose size is closest to 3 by 3.
     Dim s As Icon = New System.Drawing.Icon(My.Resources.OK, 3, 3)
     bOk.Image = s.ToBitmap
+    s.Dispose()
   End Sub
 
   Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown

@@ -18,6 +18,7 @@ Public Class fAddText
     Private Sub fAddText_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim tmpIcon As New Icon(My.Resources.OK, 3, 3)
         bOk.Image = tmpIcon.ToBitmap
+        tmpIcon.Dispose()
     End Sub
 
     Private Sub fMain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown

@@ -10,6 +10,7 @@ Public Class fHystoryMsg
     Private Sub fHystoryMsg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim c As New Icon(My.Resources.Help, 3, 3)
         bhelp.Image = c.ToBitmap
+        c.Dispose()
     End Sub
 
     Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
