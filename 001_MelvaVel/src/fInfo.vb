@@ -6,11 +6,11 @@ Public Class fInfo
             lURL.Text = tC.Document.Url.ToString
             lPSize.Text = tC.DocumentStream.Length / 1024
             Try
-                Dim tI As Integer = lPSize.Text.IndexOf(".")
+                Dim tI As Integer = lPSize.Text.IndexOf(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator)
                 If tI >= 0 Then
-                    ' Keeps two digits after the point, e.g. 12345 / 1024 = 12.0556640625 gives
-                    ' "12.05"; with fewer digits Remove throws and the catch leaves the text as
-                    ' is.
+                    ' Keeps two digits after the culture's decimal separator, e.g. 12345 / 1024 =
+                    ' 12.0556640625 gives "12.05"; with fewer digits Remove throws and the catch
+                    ' leaves the text as is.
                     lPSize.Text = lPSize.Text.Remove(tI + 3, lPSize.Text.Length - (tI + 3))
                 End If
             Catch ex As Exception
