@@ -164,10 +164,9 @@ Public Class fTabs
                     End If
                     .TextAlign = ContentAlignment.TopLeft
                     Try
-                        ' Titles shorter than 25 characters make the count negative, so Remove
-                        ' throws and the caught exception leaves them unchanged; a 40-character
-                        ' title keeps its first 25 characters plus "...".
-                        tool = tool.Remove(25, tool.Length - 25) & "..."
+                        ' Titles of up to 25 characters stay unchanged; a 40-character title keeps
+                        ' its first 25 characters plus "...".
+                        If tool.Length > 25 Then tool = tool.Remove(25, tool.Length - 25) & "..."
                     Catch ex As Exception
                     End Try
                     .Text = "  " & tool
