@@ -185,7 +185,8 @@ Public Class fMain
         End If
     End Sub
     Private Sub ListB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListB.SelectedIndexChanged
-        web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
+        ' Clearing the list for a new search leaves no item selected, and the page stays.
+        If ListB.SelectedItem IsNot Nothing Then web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
     End Sub
     Private Sub tabC_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabC.SelectedIndexChanged
         ' Index 1 is the Search tab; this also runs when the /Search argument selects it.
