@@ -1,4 +1,3 @@
-Imports MelvaVel.Plugin
 Imports System.Security.Permissions
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form

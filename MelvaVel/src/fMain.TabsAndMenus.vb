@@ -289,7 +289,7 @@ Partial Public Class fMain
 #Region "Edit"
     Private Sub InternetOptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
         ' Wait is True, so this blocks until the Internet Options dialog closes.
-        Shell("rundll32.exe shell32.dll,Control_RunDLL Inetcpl.cpl,,0", 1, True)
+        Shell("rundll32.exe shell32.dll,Control_RunDLL Inetcpl.cpl,,0", AppWinStyle.NormalFocus, True)
     End Sub
     Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
         My.Settings.Home = cmbAdd.Text
@@ -539,13 +539,13 @@ Partial Public Class fMain
     Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         ' The help program is optional; nothing happens if it is not next to the executable.
         If My.Computer.FileSystem.FileExists(currpath & "\Help Desk\Help.exe") Then
-            Shell(currpath & "\Help Desk\Help.exe /Main", 1)
+            Shell(currpath & "\Help Desk\Help.exe /Main", AppWinStyle.NormalFocus)
         End If
     End Sub
 
     Private Sub SearchToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem1.Click
         If My.Computer.FileSystem.FileExists(currpath & "\Help Desk\Help.exe") Then
-            Shell(currpath & "\Help Desk\Help.exe /Search", 1)
+            Shell(currpath & "\Help Desk\Help.exe /Search", AppWinStyle.NormalFocus)
         End If
     End Sub
 
