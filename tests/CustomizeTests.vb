@@ -47,7 +47,7 @@ Public Class CustomizeTests
         Dim options = Customize(main)
         Assert.True(Read(options, Function() options.rbtabSystem.Checked))
         Save(main, options, Sub()
-                                options.rbtabcuastome.Checked = True
+                                options.rbtabCustom.Checked = True
                                 options.cmbtadd.Text = page
                             End Sub)
         Assert.Equal(0, Read(main, Function() MelvaVel.My.MySettings.Default.TabType))
@@ -104,7 +104,7 @@ Public Class CustomizeTests
         Dim options = Customize(main)
         Assert.False(Read(options, Function() options.btcurr.Enabled))
         Save(main, options, Sub()
-                                options.rbtabcuastome.Checked = True
+                                options.rbtabCustom.Checked = True
                                 options.btcurr.PerformClick()
                             End Sub)
         Act(main, Sub() main.NewT.PerformClick())

@@ -13,7 +13,7 @@ Public Class StartMenuTests
         Using file As IO.FileStream = IO.File.Create(report)
             dup2(file.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
         End Using
-        Act(main, Sub() main.StartMenuIntermetToolStripMenuItem.PerformClick())
+        Act(main, Sub() main.StartMenuInternetToolStripMenuItem.PerformClick())
         Dim browser As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MelvaVel.exe")
         WaitFor(Function() If(IO.File.ReadAllText(report).Contains("Start menu Internet: " & browser), report, Nothing), "the helper's report")
     End Sub

@@ -12,7 +12,7 @@ Public Class TextTests
         If Child.Spawned() Then Return
         Dim main As MelvaVel.fMain = Nothing
         PageWithText(main)
-        Act(main, Sub() main.ExtractBodytripMenuItem.PerformClick())
+        Act(main, Sub() main.ExtractBodyToolStripMenuItem.PerformClick())
         Dim text = WaitForm(Of MelvaVel.fText)()
         Assert.Equal("Hello world & more", Read(text, Function() text.tBody.Text))
         Assert.Equal("Body text : Text page", Read(text, Function() text.lTitle.Text))

@@ -86,14 +86,14 @@ Public Class fAbout
     s.Dispose()
   End Sub
 
-  Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+  Private Sub fAbout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
     X.Text = e.Location.X
     Y.Text = e.Location.Y
     sys.Enabled = False
     Me.Cursor = Cursors.SizeAll
   End Sub
 
-  Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+  Private Sub fAbout_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
     ' A disabled sys button marks a drag started by MouseDown, so a release with no press on the
     ' form does nothing.
     If sys.Enabled = False Then

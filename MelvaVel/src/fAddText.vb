@@ -21,7 +21,7 @@ Public Class fAddText
         tmpIcon.Dispose()
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fAddText_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
         ' A disabled sys button marks a press on the background; MouseUp moves the window only
@@ -30,7 +30,7 @@ Public Class fAddText
         Me.Cursor = System.Windows.Forms.Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fAddText_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If sys.Enabled = False Then
             Me.Cursor = System.Windows.Forms.Cursors.Arrow
             ' Moves the window by the drag distance: pressed at X=10 and released at X=50 moves it

@@ -39,7 +39,7 @@ Partial Class fCustome
         Me.Label2 = New System.Windows.Forms.Label
         Me.cmbAdd = New System.Windows.Forms.ComboBox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.rbtabcuastome = New System.Windows.Forms.RadioButton
+        Me.rbtabCustom = New System.Windows.Forms.RadioButton
         Me.Label7 = New System.Windows.Forms.Label
         Me.rbtabBlank = New System.Windows.Forms.RadioButton
         Me.Label4 = New System.Windows.Forms.Label
@@ -238,7 +238,7 @@ Partial Class fCustome
         'GroupBox1
         '
         Me.GroupBox1.BackColor = System.Drawing.Color.Transparent
-        Me.GroupBox1.Controls.Add(Me.rbtabcuastome)
+        Me.GroupBox1.Controls.Add(Me.rbtabCustom)
         Me.GroupBox1.Controls.Add(Me.Label7)
         Me.GroupBox1.Controls.Add(Me.rbtabBlank)
         Me.GroupBox1.Controls.Add(Me.Label4)
@@ -255,20 +255,20 @@ Partial Class fCustome
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Tab pages"
         '
-        'rbtabcuastome
+        'rbtabCustom
         '
-        Me.rbtabcuastome.AutoSize = True
-        Me.rbtabcuastome.Checked = True
-        Me.rbtabcuastome.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.rbtabcuastome.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.rbtabcuastome.Location = New System.Drawing.Point(9, 19)
-        Me.rbtabcuastome.Name = "rbtabcuastome"
-        Me.rbtabcuastome.Size = New System.Drawing.Size(108, 17)
-        Me.rbtabcuastome.TabIndex = 33
-        Me.rbtabcuastome.TabStop = True
-        Me.rbtabcuastome.Text = "Use specific URL"
-        Me.ToolTip.SetToolTip(Me.rbtabcuastome, "You may able to select a specific URL")
-        Me.rbtabcuastome.UseVisualStyleBackColor = True
+        Me.rbtabCustom.AutoSize = True
+        Me.rbtabCustom.Checked = True
+        Me.rbtabCustom.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.rbtabCustom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbtabCustom.Location = New System.Drawing.Point(9, 19)
+        Me.rbtabCustom.Name = "rbtabCustom"
+        Me.rbtabCustom.Size = New System.Drawing.Size(108, 17)
+        Me.rbtabCustom.TabIndex = 33
+        Me.rbtabCustom.TabStop = True
+        Me.rbtabCustom.Text = "Use specific URL"
+        Me.ToolTip.SetToolTip(Me.rbtabCustom, "You may able to select a specific URL")
+        Me.rbtabCustom.UseVisualStyleBackColor = True
         '
         'Label7
         '
@@ -520,7 +520,7 @@ Partial Class fCustome
     Friend WithEvents bcan As System.Windows.Forms.Button
     Friend WithEvents bhelp As System.Windows.Forms.Button
     Friend WithEvents OpenD As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents rbtabcuastome As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtabCustom As System.Windows.Forms.RadioButton
     Friend WithEvents bDefault As System.Windows.Forms.Button
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents BDelHis As System.Windows.Forms.Button

@@ -17,7 +17,7 @@ Public Class fCustome
         cmbAdd.Text = My.Settings.Home
         ' 0 means a specific URL, 1 the system message; any other stored value loads as blank.
         If My.Settings.TabType = 0 Then
-            rbtabcuastome.Checked = True
+            rbtabCustom.Checked = True
         ElseIf My.Settings.TabType = 1 Then
             rbtabSystem.Checked = True
         Else
@@ -39,7 +39,7 @@ Public Class fCustome
 
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fCustome_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' The hidden X and Y boxes hold the press point; a disabled sys marks a drag in progress.
         X.Text = (e.Location.X)
         Y.Text = (e.Location.Y)
@@ -47,7 +47,7 @@ Public Class fCustome
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fCustome_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' Moves only after a press on this form has set the hidden sys button's flag.
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
@@ -78,10 +78,10 @@ Public Class fCustome
 
     Private Sub btcurr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btcurr.Click
         cmbtadd.Text = fMain.cmbAdd.Text
-        rbtabcuastome.Checked = True
+        rbtabCustom.Checked = True
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btbrowse.Click
+    Private Sub btbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btbrowse.Click
         If OpenD.ShowDialog = Windows.Forms.DialogResult.OK Then
             cmbtadd.Text = OpenD.FileName
         End If
@@ -118,7 +118,7 @@ Public Class fCustome
             My.Settings.Home = cmbAdd.Text
         End If
 
-        If rbtabcuastome.Checked = True Then
+        If rbtabCustom.Checked = True Then
             My.Settings.TabType = 0
             ' tabURL is kept only for a specific tab URL; other modes leave the old value stored.
             My.Settings.tabURL = cmbtadd.Text
@@ -150,8 +150,8 @@ Public Class fCustome
         End If
     End Sub
 
-    Private Sub rbtabcuastome_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtabcuastome.CheckedChanged
-        If rbtabcuastome.Checked = True Then
+    Private Sub rbtabCustom_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtabCustom.CheckedChanged
+        If rbtabCustom.Checked = True Then
             cmbtadd.Enabled = True
             btbrowse.Enabled = True
             btcurr.Enabled = True

@@ -27,7 +27,7 @@ Public Class fHistory
     End Sub
 
     'Handles the form with left-mouse down to move around screen.
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fHistory_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' The press point is kept in the hidden X and Y boxes, and a disabled sys marks a drag in
         ' progress.
         X.Text = e.Location.X
@@ -36,7 +36,7 @@ Public Class fHistory
         Me.Cursor = Cursors.SizeAll
     End Sub
     'Handles the form with left-mouse up to move around screen.
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fHistory_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
             ' The form moves only on release, by the mouse offset: pressed at (10,5) and released

@@ -13,14 +13,14 @@ Public Class fHystoryMsg
         c.Dispose()
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fHystoryMsg_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
         sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fHystoryMsg_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         ' The hidden sys button's disabled state marks a drag in progress.
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow

@@ -29,14 +29,14 @@ Public Class fInfo
         bOk.Image = tmpicoOk.ToBitmap
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fInfo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
         sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fInfo_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' Only a press that began on the form clears sys.Enabled.
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow

@@ -21,8 +21,8 @@ Partial Public Class fMain
         My.Settings.Save()
         With My.Settings.HistoryList.GetEnumerator()
             While .MoveNext
-                Dim vtype As String = .Current
-                cmbAdd.AutoCompleteCustomSource.Add(vtype)
+                Dim address As String = .Current
+                cmbAdd.AutoCompleteCustomSource.Add(address)
             End While
         End With
         pprogress.Visible = False
@@ -267,13 +267,13 @@ Partial Public Class fMain
 
         ' Each command-line argument gets its own tab. The splash screen and home page are used
         ' only when there are no arguments.
-        For Each vtype As String In My.Application.CommandLineArgs
+        For Each address As String In My.Application.CommandLineArgs
 
 
             NewT_Click(sender, e)
             Try
                 For Each Component As WebBrowser In TabC.SelectedTab.Controls
-                    Component.Navigate(vtype)
+                    Component.Navigate(address)
                 Next
                 clicked = True
             Finally

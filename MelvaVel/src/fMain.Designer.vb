@@ -40,8 +40,8 @@ Partial Class fMain
         Me.ToolStripMenuItem16 = New System.Windows.Forms.ToolStripMenuItem
         Me.SelectAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.toolStripSeparator18 = New System.Windows.Forms.ToolStripSeparator
-        Me.ExtractBodytripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.HTMLtripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExtractBodyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExtractHTMLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem
         Me.SwitchTabForwardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SwitchTabBackwardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -71,7 +71,7 @@ Partial Class fMain
         Me.OptionsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator23 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem
-        Me.StartMenuIntermetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.StartMenuInternetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ContentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SearchToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -92,7 +92,7 @@ Partial Class fMain
         Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PrintPreviewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator
-        Me.InfoStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.toolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -103,7 +103,7 @@ Partial Class fMain
         Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.toolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
-        Me.ExtracToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExtractToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem
         Me.STabFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -116,7 +116,7 @@ Partial Class fMain
         Me.TitleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ZoneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.SecurtyToolSrtripMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.SecurityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FullScreenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem
         Me.GoBackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -380,7 +380,7 @@ Partial Class fMain
         '
         'EditToolStripMenuItem1
         '
-        Me.EditToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem15, Me.ToolStripSeparator28, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem1, Me.ToolStripMenuItem16, Me.SelectAllToolStripMenuItem1, Me.toolStripSeparator18, Me.ExtractBodytripMenuItem, Me.HTMLtripMenuItem})
+        Me.EditToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem15, Me.ToolStripSeparator28, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem1, Me.ToolStripMenuItem16, Me.SelectAllToolStripMenuItem1, Me.toolStripSeparator18, Me.ExtractBodyToolStripMenuItem, Me.ExtractHTMLToolStripMenuItem})
         Me.EditToolStripMenuItem1.Name = "EditToolStripMenuItem1"
         Me.EditToolStripMenuItem1.Size = New System.Drawing.Size(37, 20)
         Me.EditToolStripMenuItem1.Text = "&Edit"
@@ -442,19 +442,19 @@ Partial Class fMain
         Me.toolStripSeparator18.Name = "toolStripSeparator18"
         Me.toolStripSeparator18.Size = New System.Drawing.Size(189, 6)
         '
-        'ExtractBodytripMenuItem
+        'ExtractBodyToolStripMenuItem
         '
-        Me.ExtractBodytripMenuItem.BackColor = System.Drawing.Color.Honeydew
-        Me.ExtractBodytripMenuItem.Name = "ExtractBodytripMenuItem"
-        Me.ExtractBodytripMenuItem.Size = New System.Drawing.Size(192, 22)
-        Me.ExtractBodytripMenuItem.Text = "Extract body text"
+        Me.ExtractBodyToolStripMenuItem.BackColor = System.Drawing.Color.Honeydew
+        Me.ExtractBodyToolStripMenuItem.Name = "ExtractBodyToolStripMenuItem"
+        Me.ExtractBodyToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.ExtractBodyToolStripMenuItem.Text = "Extract body text"
         '
-        'HTMLtripMenuItem
+        'ExtractHTMLToolStripMenuItem
         '
-        Me.HTMLtripMenuItem.BackColor = System.Drawing.Color.Honeydew
-        Me.HTMLtripMenuItem.Name = "HTMLtripMenuItem"
-        Me.HTMLtripMenuItem.Size = New System.Drawing.Size(192, 22)
-        Me.HTMLtripMenuItem.Text = "Extract HTML"
+        Me.ExtractHTMLToolStripMenuItem.BackColor = System.Drawing.Color.Honeydew
+        Me.ExtractHTMLToolStripMenuItem.Name = "ExtractHTMLToolStripMenuItem"
+        Me.ExtractHTMLToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.ExtractHTMLToolStripMenuItem.Text = "Extract HTML"
         '
         'ToolStripMenuItem10
         '
@@ -617,7 +617,7 @@ Partial Class fMain
         '
         'ToolsToolStripMenuItem1
         '
-        Me.ToolsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem12, Me.ToolStripSeparator27, Me.CustomizeToolStripMenuItem1, Me.OptionsToolStripMenuItem1, Me.ToolStripSeparator23, Me.ToolStripMenuItem11, Me.StartMenuIntermetToolStripMenuItem})
+        Me.ToolsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem12, Me.ToolStripSeparator27, Me.CustomizeToolStripMenuItem1, Me.OptionsToolStripMenuItem1, Me.ToolStripSeparator23, Me.ToolStripMenuItem11, Me.StartMenuInternetToolStripMenuItem})
         Me.ToolsToolStripMenuItem1.Name = "ToolsToolStripMenuItem1"
         Me.ToolsToolStripMenuItem1.Size = New System.Drawing.Size(44, 20)
         Me.ToolsToolStripMenuItem1.Text = "&Tools"
@@ -661,12 +661,12 @@ Partial Class fMain
         Me.ToolStripMenuItem11.Size = New System.Drawing.Size(181, 22)
         Me.ToolStripMenuItem11.Text = "&Internet options..."
         '
-        'StartMenuIntermetToolStripMenuItem
+        'StartMenuInternetToolStripMenuItem
         '
-        Me.StartMenuIntermetToolStripMenuItem.BackColor = System.Drawing.Color.Honeydew
-        Me.StartMenuIntermetToolStripMenuItem.Name = "StartMenuIntermetToolStripMenuItem"
-        Me.StartMenuIntermetToolStripMenuItem.Size = New System.Drawing.Size(181, 22)
-        Me.StartMenuIntermetToolStripMenuItem.Text = "Start menu Internet"
+        Me.StartMenuInternetToolStripMenuItem.BackColor = System.Drawing.Color.Honeydew
+        Me.StartMenuInternetToolStripMenuItem.Name = "StartMenuInternetToolStripMenuItem"
+        Me.StartMenuInternetToolStripMenuItem.Size = New System.Drawing.Size(181, 22)
+        Me.StartMenuInternetToolStripMenuItem.Text = "Start menu Internet"
         '
         'HelpToolStripMenuItem1
         '
@@ -720,7 +720,7 @@ Partial Class fMain
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.toolStripSeparator, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ToolStripSeparator6, Me.ToolStripMenuItem1, Me.toolStripSeparator1, Me.ToolStripMenuItem2, Me.PrintToolStripMenuItem, Me.PrintPreviewToolStripMenuItem, Me.ToolStripSeparator13, Me.InfoStripMenuItem, Me.ToolStripMenuItem3, Me.toolStripSeparator2, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.toolStripSeparator, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ToolStripSeparator6, Me.ToolStripMenuItem1, Me.toolStripSeparator1, Me.ToolStripMenuItem2, Me.PrintToolStripMenuItem, Me.PrintPreviewToolStripMenuItem, Me.ToolStripSeparator13, Me.InfoToolStripMenuItem, Me.ToolStripMenuItem3, Me.toolStripSeparator2, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(43, 20)
         Me.FileToolStripMenuItem.Text = "&Page"
@@ -823,13 +823,13 @@ Partial Class fMain
         Me.ToolStripSeparator13.Name = "ToolStripSeparator13"
         Me.ToolStripSeparator13.Size = New System.Drawing.Size(174, 6)
         '
-        'InfoStripMenuItem
+        'InfoToolStripMenuItem
         '
-        Me.InfoStripMenuItem.BackColor = System.Drawing.Color.Honeydew
-        Me.InfoStripMenuItem.Name = "InfoStripMenuItem"
-        Me.InfoStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.I), System.Windows.Forms.Keys)
-        Me.InfoStripMenuItem.Size = New System.Drawing.Size(177, 22)
-        Me.InfoStripMenuItem.Text = "Information"
+        Me.InfoToolStripMenuItem.BackColor = System.Drawing.Color.Honeydew
+        Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
+        Me.InfoToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.I), System.Windows.Forms.Keys)
+        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.InfoToolStripMenuItem.Text = "Information"
         '
         'ToolStripMenuItem3
         '
@@ -854,7 +854,7 @@ Partial Class fMain
         '
         'EditToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.ToolStripMenuItem9, Me.PasteToolStripMenuItem, Me.SelectAllToolStripMenuItem, Me.toolStripSeparator4, Me.ExtracToolStripMenuItem, Me.ToolStripMenuItem4})
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.ToolStripMenuItem9, Me.PasteToolStripMenuItem, Me.SelectAllToolStripMenuItem, Me.toolStripSeparator4, Me.ExtractToolStripMenuItem, Me.ToolStripMenuItem4})
         Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
         Me.EditToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.EditToolStripMenuItem.Text = "&Edit"
@@ -915,12 +915,12 @@ Partial Class fMain
         Me.toolStripSeparator4.Name = "toolStripSeparator4"
         Me.toolStripSeparator4.Size = New System.Drawing.Size(189, 6)
         '
-        'ExtracToolStripMenuItem
+        'ExtractToolStripMenuItem
         '
-        Me.ExtracToolStripMenuItem.BackColor = System.Drawing.Color.Honeydew
-        Me.ExtracToolStripMenuItem.Name = "ExtracToolStripMenuItem"
-        Me.ExtracToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
-        Me.ExtracToolStripMenuItem.Text = "Show page &text..."
+        Me.ExtractToolStripMenuItem.BackColor = System.Drawing.Color.Honeydew
+        Me.ExtractToolStripMenuItem.Name = "ExtractToolStripMenuItem"
+        Me.ExtractToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.ExtractToolStripMenuItem.Text = "Show page &text..."
         '
         'ToolStripMenuItem4
         '
@@ -931,7 +931,7 @@ Partial Class fMain
         '
         'ToolStripMenuItem5
         '
-        Me.ToolStripMenuItem5.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.STabFToolStripMenuItem, Me.STabBFToolStripMenuItem, Me.ToolStripSeparator12, Me.TabsummaryToolStripMenu, Me.HistoryToolStripMenuItem, Me.ViewTextToolStripMenuItem1, Me.ToolStripSeparator11, Me.TitleToolStripMenuItem, Me.ZoneToolStripMenuItem, Me.ToolStripSeparator3, Me.SecurtyToolSrtripMenu, Me.FullScreenToolStripMenuItem})
+        Me.ToolStripMenuItem5.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.STabFToolStripMenuItem, Me.STabBFToolStripMenuItem, Me.ToolStripSeparator12, Me.TabsummaryToolStripMenu, Me.HistoryToolStripMenuItem, Me.ViewTextToolStripMenuItem1, Me.ToolStripSeparator11, Me.TitleToolStripMenuItem, Me.ZoneToolStripMenuItem, Me.ToolStripSeparator3, Me.SecurityToolStripMenuItem, Me.FullScreenToolStripMenuItem})
         Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
         Me.ToolStripMenuItem5.Size = New System.Drawing.Size(41, 20)
         Me.ToolStripMenuItem5.Text = "&View"
@@ -1004,12 +1004,12 @@ Partial Class fMain
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         Me.ToolStripSeparator3.Size = New System.Drawing.Size(261, 6)
         '
-        'SecurtyToolSrtripMenu
+        'SecurityToolStripMenuItem
         '
-        Me.SecurtyToolSrtripMenu.BackColor = System.Drawing.Color.Honeydew
-        Me.SecurtyToolSrtripMenu.Name = "SecurtyToolSrtripMenu"
-        Me.SecurtyToolSrtripMenu.Size = New System.Drawing.Size(264, 22)
-        Me.SecurtyToolSrtripMenu.Text = "Securty encription"
+        Me.SecurityToolStripMenuItem.BackColor = System.Drawing.Color.Honeydew
+        Me.SecurityToolStripMenuItem.Name = "SecurityToolStripMenuItem"
+        Me.SecurityToolStripMenuItem.Size = New System.Drawing.Size(264, 22)
+        Me.SecurityToolStripMenuItem.Text = "Securty encription"
         '
         'FullScreenToolStripMenuItem
         '

@@ -25,8 +25,8 @@ Partial Class fMain
     Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExtractBodytripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HTMLtripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtractBodyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtractHTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator

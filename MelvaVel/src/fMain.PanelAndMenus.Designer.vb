@@ -23,14 +23,14 @@ Partial Class fMain
     Friend WithEvents bFull2 As System.Windows.Forms.Button
     Friend WithEvents tPaint As System.Windows.Forms.Timer
     Friend WithEvents bSec As System.Windows.Forms.Button
-    Friend WithEvents SecurtyToolSrtripMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SecurityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TabsummaryToolStripMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents TabSummaryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents bHis As System.Windows.Forms.Button
-    Friend WithEvents ExtracToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtractToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewTextToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -39,7 +39,7 @@ Partial Class fMain
     Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents TabImages As System.Windows.Forms.ImageList
     Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents InfoStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents bclose As System.Windows.Forms.Button
     Friend WithEvents bMax As System.Windows.Forms.Button
     Friend WithEvents bMin As System.Windows.Forms.Button

@@ -108,7 +108,7 @@ Partial Public Class fMain
     ''' Refreshes the View check marks from settings on every menu click, so changes made in other
     ''' windows show up.
     ''' </summary>
-    Private Sub MenuStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MainMenu.ItemClicked
+    Private Sub MainMenu_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MainMenu.ItemClicked
         TitleToolStripMenuItem1.Checked = My.Settings.ShwTitle
         ZoneToolStripMenuItem1.Checked = My.Settings.ShwZone
     End Sub
@@ -189,7 +189,7 @@ Partial Public Class fMain
 #Region "Mainmenu Pop"
 
 
-    Private Sub InfoStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoStripMenuItem.Click
+    Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
         fInfo.Dispose()
         fInfo.ShowDialog()
     End Sub
@@ -306,7 +306,7 @@ Partial Public Class fMain
             bFull2_Click(sender, e)
         End If
     End Sub
-    Private Sub ExtractBodytripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtractBodytripMenuItem.Click
+    Private Sub ExtractBodyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtractBodyToolStripMenuItem.Click
         fText.Dispose()
         For Each w As WebBrowser In TabC.SelectedTab.Controls
             ' Document is Nothing before a page has loaded, and ActiveElement can be Nothing;
@@ -315,7 +315,7 @@ Partial Public Class fMain
         Next
         fText.ShowDialog()
     End Sub
-    Private Sub HTMLtripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTMLtripMenuItem.Click
+    Private Sub ExtractHTMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtractHTMLToolStripMenuItem.Click
         fText.Dispose()
         For Each w As WebBrowser In TabC.SelectedTab.Controls
             ' Same preconditions as the text extraction: the tab must hold a loaded document with
@@ -397,7 +397,7 @@ Partial Public Class fMain
         For Each w As WebBrowser In TabC.SelectedTab.Controls
             fText.tBody.Text = w.Document.ActiveElement.OuterText
         Next
-        ' Same extraction as ExtractBodytripMenuItem_Click, with all text preselected for copying.
+        ' Same extraction as ExtractBodyToolStripMenuItem_Click, with all text preselected for copying.
         fText.tBody.SelectAll()
         fText.ShowDialog()
     End Sub
@@ -418,7 +418,7 @@ Partial Public Class fMain
         fHistory.ShowDialog()
     End Sub
     Private Sub TextExtractToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextExtractToolStripMenuItem.Click
-        ExtractBodytripMenuItem_Click(sender, e)
+        ExtractBodyToolStripMenuItem_Click(sender, e)
     End Sub
 
 
@@ -549,7 +549,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub StartMenuIntermetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartMenuIntermetToolStripMenuItem.Click
+    Private Sub StartMenuInternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartMenuInternetToolStripMenuItem.Click
         ' Launched only if present; a missing file gives no message.
         If My.Computer.FileSystem.FileExists(currpath & "\StartMenuWebX.exe") Then
             System.Diagnostics.Process.Start(currpath & "\StartMenuWebX.exe")

@@ -32,7 +32,7 @@ Partial Public Class fMain
     Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents StartMenuIntermetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartMenuInternetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
     ''' Dim at class level makes this field Private. It starts at zero for every new instance of the

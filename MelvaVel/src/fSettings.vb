@@ -36,7 +36,7 @@ Public Class fSettings
         bhelp.Image = icH.ToBitmap
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fSettings_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' The hidden X and Y boxes hold the press point; a disabled sys marks a drag in progress.
         X.Text = (e.Location.X)
         Y.Text = (e.Location.Y)
@@ -44,7 +44,7 @@ Public Class fSettings
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fSettings_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
             Me.Left = Me.Left + (e.Location.X - X.Text)

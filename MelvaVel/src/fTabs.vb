@@ -53,14 +53,14 @@ Public Class fTabs
         bhelp.Image = New Icon(My.Resources.Help, 3, 3).ToBitmap
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fTabs_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
         sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fTabs_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' A disabled sys marks a drag that began with MouseDown on this form.
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow

@@ -26,14 +26,14 @@ Public Class fText
     ''' Starts a drag: the press point goes into the hidden X and Y boxes, and sys.Enabled = False
     ''' marks the drag as active.
     ''' </summary>
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fText_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
         sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fText_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
             ' Moves the form by the mouse offset. For example, pressed at (10, 5) and released at

@@ -25,7 +25,7 @@ Public Class fWhatsNew
 
     End Sub
 #Region "Moving the form"
-    Private Sub fMain_MouseDown(ByVal sender As Object, _
+    Private Sub fWhatsNew_MouseDown(ByVal sender As Object, _
                  ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
@@ -35,7 +35,7 @@ Public Class fWhatsNew
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, _
+    Private Sub fWhatsNew_MouseUp(ByVal sender As Object, _
                 ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
