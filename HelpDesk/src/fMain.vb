@@ -165,14 +165,14 @@ Public Class fMain
     Private Sub bSearch_Click(sender As Object, e As EventArgs) Handles bSearch.Click
         ListB.Items.Clear()
         ListB.Enabled = True
-        For Each fileReader As String In My.Computer.FileSystem.GetFiles( _
+        For Each pagePath As String In My.Computer.FileSystem.GetFiles( _
                                         currPath, _
                                         FileIO.SearchOption.SearchTopLevelOnly, "*.htm")
-            Dim cnt As String = My.Computer.FileSystem.ReadAllText(fileReader).ToLower
+            Dim content As String = My.Computer.FileSystem.ReadAllText(pagePath).ToLower
             ' Both sides are lowered, so matching ignores case; the raw file text is searched,
             ' markup included.
-            If cnt.Contains(tFind.Text.ToLower) Then
-                Dim fileName As String = My.Computer.FileSystem.GetFileInfo(fileReader).Name
+            If content.Contains(tFind.Text.ToLower) Then
+                Dim fileName As String = My.Computer.FileSystem.GetFileInfo(pagePath).Name
                 ' Strips ".htm": "FAQ.htm" becomes "FAQ"; ListB_SelectedIndexChanged adds it back.
                 fileName = fileName.Remove(fileName.Length - 4, 4)
                 ListB.Items.Add(fileName)
